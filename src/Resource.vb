@@ -141,7 +141,7 @@ Public Module ResourcesProxy
     ''' </summary>
     Public Function GetImageList() As List(Of ResInfo)
         Dim ImgList As New List(Of ResInfo)
-        For Each de In My.Resources.ResourceManager.GetResourceSet(System.Globalization.CultureInfo.InvariantCulture, False, False)
+        For Each de In My.Resources.ResourceManager.GetResourceSet(System.Globalization.CultureInfo.InvariantCulture, True, False)
             If de Is Nothing Then Continue For
             Dim r As New ResInfo
             If TypeOf de Is DictionaryEntry Then
