@@ -18,15 +18,17 @@ Public Class XMLLocalizator
     Private Shared _currentCulture As String = String.Empty
     Friend Overridable ReadOnly Property Dic As Dictionary(Of String, String)
         Get
-            ' A selected culture's table is read only while nothing is cached. XDoc2Dic then
-            ' stores it as the shared table for every instance.
+            ' A selected culture's table is read while nothing, or another culture's table, is
+            ' cached. XDoc2Dic then stores it as the shared table for every instance.
             If Not String.IsNullOrEmpty(_selectedCulture) Then
                 'Get non default culture dictionary
-                If _Dic Is Nothing Then
+                If _Dic Is Nothing OrElse _currentCulture <> _selectedCulture Then
                     Try
                         Dim ci As New CultureInfo(_selectedCulture)
                         Dim xmlRes As XDocument = XDocument.Parse(My.Resources.ResourceManager.GetString(LocText, ci))
-                        Return XDoc2Dic(xmlRes)
+                        _Dic = XDoc2Dic(xmlRes)
+                        _currentCulture = _selectedCulture
+                        Return _Dic
                     Catch ex As Exception
                         Throw (New Exception("Can not read localization file " & LocText))
                     End Try

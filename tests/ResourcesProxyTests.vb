@@ -37,6 +37,22 @@ Public Class ResourcesProxyTests
     End Sub
 
     <Fact>
+    Public Sub SetCulture_SwitchesTableAfterLookup()
+        Assert.Equal("&Save", ResStr("btnSave"))
+        ResourcesProxy.SetCulture("ru")
+        Assert.Equal("&Сохранить", ResStr("btnSave"))
+        ResourcesProxy.SetCulture("")
+        Assert.Equal("&Save", ResStr("btnSave"))
+    End Sub
+
+    <Fact>
+    Public Sub SetCulture_UnknownCultureAfterLookupGivesKeyBack()
+        Assert.Equal("&Save", ResStr("btnSave"))
+        ResourcesProxy.SetCulture("no-such-culture")
+        Assert.Equal("btnSave", ResStr("btnSave"))
+    End Sub
+
+    <Fact>
     Public Sub ResImg_FallsBackToGivenImageThenDefaultIcon()
         Assert.Equal(ImageFormat.Png, ResImg("cmd_Action").RawFormat)
         Dim given As New Drawing.Bitmap(4, 4)
