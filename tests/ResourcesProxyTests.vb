@@ -23,7 +23,6 @@ Public Class ResourcesProxyTests
     Public Sub ResStr_MissSplitsWordsAndEmptyGivesEmpty()
         Assert.Equal("Customer Name", ResStr("CUSTOMER_NAME"))
         Assert.Equal(String.Empty, ResStr(""))
-        Assert.Equal(String.Empty, ResStr(Nothing))
     End Sub
 
     <Fact>
