@@ -90,6 +90,12 @@ Public Class ResourcesProxyTests
         Assert.Equal(256, list.FindAll(Function(r) r.Extention = "png").Count)
         Assert.All(list, Sub(r) Assert.Equal("16x16", r.Size))
         Assert.Equal("&Save", list.Find(Function(r) r.Code = "btnSave").Descriptn)
+        ' A new AppDomain has loaded no resource yet, as at a program's start.
+        AppDomain.CreateDomain("NothingLoaded", Nothing, AppDomain.CurrentDomain.SetupInformation).DoCallBack(AddressOf ListImages)
+    End Sub
+
+    Private Shared Sub ListImages()
+        Assert.Equal(415, GetImageList().Count)
     End Sub
 
     <Fact>
