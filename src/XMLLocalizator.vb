@@ -19,7 +19,7 @@ Public Class XMLLocalizator
     Friend Overridable ReadOnly Property Dic As Dictionary(Of String, String)
         Get
             ' A selected culture's table is read while nothing, or another culture's table, is
-            ' cached. XDoc2Dic then stores it as the shared table for every instance.
+            ' cached. It is then stored as the shared table for every instance.
             If Not String.IsNullOrEmpty(_selectedCulture) Then
                 'Get non default culture dictionary
                 If _Dic Is Nothing OrElse _currentCulture <> _selectedCulture Then
@@ -39,10 +39,10 @@ Public Class XMLLocalizator
             ' Without a selected culture, the shared table is reloaded whenever the UI culture
             ' changes.
             If (_Dic Is Nothing) OrElse (My.Application.UICulture.EnglishName <> _currentCulture) Then
-                _currentCulture = My.Application.UICulture.EnglishName
                 Try
                     Dim xmlRes As XDocument = XDocument.Parse(My.Resources.LocText)
                     _Dic = XDoc2Dic(xmlRes)
+                    _currentCulture = My.Application.UICulture.EnglishName
                 Catch ex As Exception
                     Throw (New Exception("Can not read localization file " & LocText))
                 End Try
@@ -53,17 +53,18 @@ Public Class XMLLocalizator
     End Property
     ''' <summary>
     ''' Keys and values are trimmed, and the first row wins on a duplicate key. A row lacking either
-    ''' attribute throws, which the callers report as the read error.
+    ''' attribute throws, which the callers report as the read error; the cached table and its
+    ''' culture then stay as they were.
     ''' </summary>
     Private Function XDoc2Dic(xmlRes As XDocument) As Dictionary(Of String, String)
-        _Dic = New Dictionary(Of String, String)
+        Dim dic As New Dictionary(Of String, String)
         Dim keyStr As String
         For Each pXML As XElement In xmlRes.Descendants(XML_Row)
             keyStr = pXML.@key.Trim()
-            If _Dic.ContainsKey(keyStr) Then Continue For
-            _Dic.Add(keyStr, pXML.@lookup.Trim())
+            If dic.ContainsKey(keyStr) Then Continue For
+            dic.Add(keyStr, pXML.@lookup.Trim())
         Next
-        Return _Dic
+        Return dic
     End Function
     Public Overrides Function GetIco(key As String) As Drawing.Icon
         Dim o = My.Resources.ResourceManager.GetObject(key)
