@@ -91,14 +91,11 @@ Public Module ResourcesProxy
             key = Regex.Replace(key, STR_ResourcePrefix, String.Empty, RegexOptions.IgnoreCase).Trim
             Dim val = BaseLocalizator.GetLocalizator("").GetIco(key)
             If val IsNot Nothing Then Return val
-            Dim b_key As String = "btn" & key
-            val = BaseLocalizator.GetLocalizator("").GetIco(b_key)
+            val = BaseLocalizator.GetLocalizator("").GetIco("btn" & key)
             If val IsNot Nothing Then Return val
-            Dim i_key As String = "ico" & key
-            val = BaseLocalizator.GetLocalizator("").GetIco(i_key)
+            val = BaseLocalizator.GetLocalizator("").GetIco("ico" & key)
             If val IsNot Nothing Then Return val
-            Dim im_key As String = "img" & key
-            val = BaseLocalizator.GetLocalizator("").GetIco(im_key)
+            val = BaseLocalizator.GetLocalizator("").GetIco("img" & key)
             If val IsNot Nothing Then Return val
         Catch ex As Exception
 
@@ -116,14 +113,11 @@ Public Module ResourcesProxy
             key = Regex.Replace(key, STR_ResourcePrefix, String.Empty, RegexOptions.IgnoreCase).Trim
             Dim val = BaseLocalizator.GetLocalizator("").GetImg(key)
             If val IsNot Nothing Then Return val
-            Dim b_key As String = "btn" & key
-            val = BaseLocalizator.GetLocalizator("").GetImg(b_key)
+            val = BaseLocalizator.GetLocalizator("").GetImg("btn" & key)
             If val IsNot Nothing Then Return val
-            Dim im_key As String = "img" & key
-            val = BaseLocalizator.GetLocalizator("").GetImg(im_key)
+            val = BaseLocalizator.GetLocalizator("").GetImg("img" & key)
             If val IsNot Nothing Then Return val
-            Dim i_key As String = "ico" & key
-            val = BaseLocalizator.GetLocalizator("").GetImg(i_key)
+            val = BaseLocalizator.GetLocalizator("").GetImg("ico" & key)
             If val IsNot Nothing Then Return val
         Catch ex As Exception
 
